@@ -47,6 +47,7 @@ Partial Class FrmAttenzione
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(35, 36)
         Me.Button1.TabIndex = 4
+        Me.Button1.Text = "No"
         Me.Button1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.Button1.UseVisualStyleBackColor = True
         '
@@ -59,6 +60,7 @@ Partial Class FrmAttenzione
         Me.BtnOk.Name = "BtnOk"
         Me.BtnOk.Size = New System.Drawing.Size(35, 36)
         Me.BtnOk.TabIndex = 3
+        Me.BtnOk.Text = "Sì"
         Me.BtnOk.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.BtnOk.UseVisualStyleBackColor = True
         '

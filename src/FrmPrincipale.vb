@@ -85,9 +85,9 @@ Public Class FrmPrincipale
             lettere = " abcdefghijklmnopqrstuvwxyz!?*<>.,=+-()_0123456789" 'memorizzo la frase normale
             letterem = " ABCDEFGHIJKLMNOPQRSTUVWXYZ" 'memorizza le maiuscole
             ball = " ⓐⓑ©ⓓⓔⓕⓖⓗⓘⓙⓚⓛⓜⓝⓞⓟⓠⓡⓢⓣⓤⓥⓦⓧⓨⓩ!?⊛<>๏,⊜⊕⊝()_0123456789"
-            spike = "" 'memorizo la frase techno
+            spike = " ᗩᗷᑕᗪᗴᖴᘜᕼᓰᒚᛕᒪᗰᑎᗝᑭᑫᖇᔕᖶᑌᐯᗯ᙭ᖻᘔ!?*<>.,=+-()_0123456789" 'memorizo la frase techno
             egipt = " ﾑ乃cd乇ｷgんiﾌズﾚﾶ刀oｱq尺丂ｲu√wﾒﾘ乙!?*<>.,=+-()_0123456789"
-            oldo = ""
+            oldo = " ɑƀℭꝺęꝼᵹℌℑȷƙꝉɱꞑꝋꝑꝗꞃſꞇųꝟƿẋȝℨ!?*<>.,=+-()_0123456789"
             changed = " αв¢∂єfgнιנкℓмиσρqяѕтυνωχуz!?●«».,=+-()_0123456789"
             haxxor = " 48(d3f9h!jk1mn0pqr57uvwxy2!?*<>.,=+-()_0123456789"
             hash = " äß¢ðëfgh¡jk£mñöÞq®§tµvwxyz!?*<>.,=+-()_0123456789 Åß©ÐËFGHÎJK£MÑØÞQ®§TÜVWX¥Z"
@@ -136,6 +136,7 @@ Public Class FrmPrincipale
                 For b = 1 To 79
                     If arrayletteret(b) = arraynick(i) Then
                         Txthash.Text = Txthash.Text + arrayhash(b)
+                        Exit For 'lo spazio sta sia tra le minuscole che tra le maiuscole
                     End If
                 Next b
             Next i
@@ -681,19 +682,23 @@ Public Class FrmPrincipale
 
     Private Sub BtnScegliCol_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnScegliCol.Click
         ColorDialog1.ShowDialog()
+        ColorDialog1.Color = Color.FromArgb(ColorDialog1.Color.ToArgb()) 'anche un colore con nome (Red) va scritto #rrggbb
         Lblcolore.BackColor = ColorDialog1.Color
         Txtcol1.Text = "[c=" + ColorTranslator.ToHtml(ColorDialog1.Color) + "]"
+        Txtcol2.Text = "[/c]"
 
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         ColorDialog1.ShowDialog()
+        ColorDialog1.Color = Color.FromArgb(ColorDialog1.Color.ToArgb()) 'anche un colore con nome (Red) va scritto #rrggbb
         Lblsfuma1.BackColor = ColorDialog1.Color
         TxtSfuma1.Text = "[c=" + ColorTranslator.ToHtml(ColorDialog1.Color) + "]"
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ColorDialog1.ShowDialog()
+        ColorDialog1.Color = Color.FromArgb(ColorDialog1.Color.ToArgb()) 'anche un colore con nome (Red) va scritto #rrggbb
         Lblsfuma2.BackColor = ColorDialog1.Color
         TxtSfuma2.Text = "[/c=" + ColorTranslator.ToHtml(ColorDialog1.Color) + "]"
     End Sub
