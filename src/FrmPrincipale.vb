@@ -494,7 +494,7 @@ Public Class FrmPrincipale
     Private Sub LstCrc1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LstCrc1.SelectedIndexChanged
         pri2 = LstCrc2.SelectedIndex
         pri = LstCrc1.SelectedIndex
-        If pri < 0 And pri2 < 0 Or pri = 0 And pri2 = 0 Then
+        If pri < 1 And pri2 < 1 Then
             TxtNick2.Text = varb.Text
         ElseIf pri < 1 And pri2 > 0 Then
             TxtNick2.Text = varb.Text + LstCrc2.Items(pri2)
@@ -507,7 +507,7 @@ Public Class FrmPrincipale
     Private Sub LstCrc2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LstCrc2.SelectedIndexChanged
         pri2 = LstCrc2.SelectedIndex
         pri = LstCrc1.SelectedIndex
-        If pri < 0 And pri2 < 0 Or pri = 0 And pri2 = 0 Then
+        If pri < 1 And pri2 < 1 Then
             TxtNick2.Text = varb.Text
         ElseIf pri < 1 And pri2 > 0 Then
             TxtNick2.Text = varb.Text + LstCrc2.Items(pri2)
@@ -559,7 +559,7 @@ Public Class FrmPrincipale
         GroupBox3.Visible = False
         GroupBox4.Visible = True
         varb.Text = TxtNick2.Text
-        html.Text = TxtNick2.Text
+        html.Text = TxtNick2.Text.Replace("&", "&amp;").Replace("<", "&lt;").Replace(">", "&gt;")
         If BtnCorsivo.BackColor = Color.Pink Then
             varb.Text = "[i]" + varb.Text + "[/i]"
         End If
@@ -681,7 +681,7 @@ Public Class FrmPrincipale
     End Sub
 
     Private Sub BtnScegliCol_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnScegliCol.Click
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         ColorDialog1.Color = Color.FromArgb(ColorDialog1.Color.ToArgb()) 'anche un colore con nome (Red) va scritto #rrggbb
         Lblcolore.BackColor = ColorDialog1.Color
         Txtcol1.Text = "[c=" + ColorTranslator.ToHtml(ColorDialog1.Color) + "]"
@@ -690,14 +690,14 @@ Public Class FrmPrincipale
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         ColorDialog1.Color = Color.FromArgb(ColorDialog1.Color.ToArgb()) 'anche un colore con nome (Red) va scritto #rrggbb
         Lblsfuma1.BackColor = ColorDialog1.Color
         TxtSfuma1.Text = "[c=" + ColorTranslator.ToHtml(ColorDialog1.Color) + "]"
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         ColorDialog1.Color = Color.FromArgb(ColorDialog1.Color.ToArgb()) 'anche un colore con nome (Red) va scritto #rrggbb
         Lblsfuma2.BackColor = ColorDialog1.Color
         TxtSfuma2.Text = "[/c=" + ColorTranslator.ToHtml(ColorDialog1.Color) + "]"

@@ -47,8 +47,8 @@ Friend Module Interfaccia
     End Sub
 
     ''' <summary>
-    ''' Presses the button and closes, as the user would, each modal window that it opens; returns
-    ''' how many there were.
+    ''' Presses the button and answers OK, as the user would, to each modal window that it opens;
+    ''' returns how many there were.
     ''' </summary>
     Function Premi(pulsante As Button) As Integer
         Dim chiusi = 0
@@ -56,7 +56,7 @@ Friend Module Interfaccia
             AddHandler t.Tick, Sub()
                                    For Each f As Form In Application.OpenForms
                                        If f.Modal Then
-                                           f.Close()
+                                           f.DialogResult = DialogResult.OK
                                            chiusi += 1
                                            Exit For
                                        End If
