@@ -46,7 +46,7 @@ Public Class FrmAttenzione
         FrmPrincipale.BtnSfumato.BackColor = Color.White
 
         'Riportare le Dimensioni del Btn Inizia
-        FrmPrincipale.Btninizia.Size = New Point(114, 40)
+        FrmPrincipale.Btninizia.Size = New Size(114, 40)
         FrmPrincipale.Btninizia.Location = New Point(322, 175)
         FrmPrincipale.Btninizia.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!)
         FrmPrincipale.Btninizia.Image = My.Resources.Resources.Start

@@ -20,7 +20,7 @@ Public Class FrmPrincipale
         TxtNick.Text = ""
         TxtNick2.Text = ""
         varb.Text = ""
-        Btninizia.Size = New Point(114, 40)
+        Btninizia.Size = New Size(114, 40)
         Btninizia.Location = New Point(322, 175)
         Btninizia.Font = New Font("Microsoft Sans Serif", 12)
 
