@@ -44,8 +44,8 @@ Public Class FrmPrincipale
     Dim lettere As String
     Dim arrayball(50) As String
     Dim ball As String
-    Dim arrayspike(50) As String
-    Dim spike As String
+    Dim arraytechno(50) As String
+    Dim techno As String
     Dim arrayegipt(50) As String
     Dim egipt As String
     Dim arrayoldo(50) As String
@@ -85,7 +85,7 @@ Public Class FrmPrincipale
             lettere = " abcdefghijklmnopqrstuvwxyz!?*<>.,=+-()_0123456789" 'memorizzo la frase normale
             letterem = " ABCDEFGHIJKLMNOPQRSTUVWXYZ" 'memorizza le maiuscole
             ball = " ⓐⓑ©ⓓⓔⓕⓖⓗⓘⓙⓚⓛⓜⓝⓞⓟⓠⓡⓢⓣⓤⓥⓦⓧⓨⓩ!?⊛<>๏,⊜⊕⊝()_0123456789"
-            spike = " ᗩᗷᑕᗪᗴᖴᘜᕼᓰᒚᛕᒪᗰᑎᗝᑭᑫᖇᔕᖶᑌᐯᗯ᙭ᖻᘔ!?*<>.,=+-()_0123456789" 'memorizo la frase techno
+            techno = " ᗩᗷᑕᗪᗴᖴᘜᕼᓰᒚᛕᒪᗰᑎᗝᑭᑫᖇᔕᖶᑌᐯᗯ᙭ᖻᘔ!?*<>.,=+-()_0123456789" 'memorizo la frase techno
             egipt = " ﾑ乃cd乇ｷgんiﾌズﾚﾶ刀oｱq尺丂ｲu√wﾒﾘ乙!?*<>.,=+-()_0123456789"
             oldo = " ɑƀℭꝺęꝼᵹℌℑȷƙꝉɱꞑꝋꝑꝗꞃſꞇųꝟƿẋȝℨ!?*<>.,=+-()_0123456789"
             changed = " αв¢∂єfgнιנкℓмиσρqяѕтυνωχуz!?●«».,=+-()_0123456789"
@@ -100,7 +100,7 @@ Public Class FrmPrincipale
                 'nel vettore arrayballoons metto tutti i singoli caratteri della frase che ho trascritto prima
                 arraylet(i) = Mid(lettere, i, 1)
                 arrayball(i) = Mid(ball, i, 1)
-                arrayspike(i) = Mid(spike, i, 1)
+                arraytechno(i) = Mid(techno, i, 1)
                 arrayegipt(i) = Mid(egipt, i, 1)
                 arrayoldo(i) = Mid(oldo, i, 1)
                 arraychanged(i) = Mid(changed, i, 1)
@@ -115,7 +115,7 @@ Public Class FrmPrincipale
                 For b = 1 To 50
                     If arraylet(b) = arraynick(i) Or arrayletm(b) = arraynick(i) Then
                         txtball.Text = txtball.Text + arrayball(b)
-                        Txttechno.Text = Txttechno.Text + arrayspike(b)
+                        Txttechno.Text = Txttechno.Text + arraytechno(b)
                         txtegipt.Text = txtegipt.Text + arrayegipt(b)
                         txtoldo.Text = txtoldo.Text + arrayoldo(b)
                         txtchanged.Text = txtchanged.Text + arraychanged(b)
